@@ -89,7 +89,7 @@ Public Class frmBrowser
     End Sub
 
     Private Sub btnReload_Click(sender As Object, e As EventArgs) Handles btnReload.Click
-        browser.Refresh()
+        browser.Reload()
     End Sub
 
 
@@ -133,7 +133,7 @@ Module Program
 
         Cef.Initialize(settings)
 
-        Dim frmcont As New frmContainer
+        Dim frmcont As frmContainer = frmContainer
         Dim Tab1 As New TitleBarTab(frmcont)
         Tab1.Content = New frmBrowser With {
             .Text = ""

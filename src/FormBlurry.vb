@@ -1,0 +1,4 @@
+'The dimmed backdrop that FormPopUp shows behind a popup.
+Public Class FormBlurry
+
+End Class
