@@ -56,7 +56,9 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub SearchLoadsTheEscapedQueryByEnterAndByButton()
-        Open(Page("home"))
+        Dim home = Page("home")
+        Open(home)
+        Wait(home, "home")
         b.tbSearch.Text = "a b&c"
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(b.tbSearch, {New KeyPressEventArgs(Chr(13))})
