@@ -125,11 +125,8 @@ Module Program
         ' Webrtc P2P API
         settings.CefCommandLineArgs.Add("enable-p2papi", "1")
 
-        settings.CefCommandLineArgs.Add("allow-running-insecure-content", "1")
         settings.CefCommandLineArgs.Add("enable-experimental-web-platform-features", "1")
-        settings.CefCommandLineArgs.Add("allow-file-access-from-files", "1")
         settings.CefCommandLineArgs.Add("allow-http-screen-capture", "1")
-        settings.CefCommandLineArgs.Add("use-fake-ui-for-media-stream", "1")
 
         Cef.Initialize(settings)
 
