@@ -61,19 +61,16 @@ Public Class frmBrowser
 
     Private Sub tbSearch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbSearch.KeyPress
         If e.KeyChar = Chr(13) Then
-            Dim tempQuery As String = "http://www.search.example/search?q=" & Uri.EscapeDataString(tbSearch.Text)
-            browser.Load(tempQuery)
+            browser.Load("http://www.search.example/search?q=" & Uri.EscapeDataString(tbSearch.Text))
         End If
     End Sub
 
     Private Sub btmSearch_Click(sender As Object, e As EventArgs) Handles btmSearch.Click
-        Dim tempQuery As String = "http://www.search.example/search?q=" & Uri.EscapeDataString(tbSearch.Text)
-        browser.Load(tempQuery)
+        browser.Load("http://www.search.example/search?q=" & Uri.EscapeDataString(tbSearch.Text))
     End Sub
 
     Private Sub btnHome_Click(sender As Object, e As EventArgs) Handles btnHome.Click
-        Dim tempQuery As String = My.Settings.HomePage
-        browser.Load(tempQuery)
+        browser.Load(My.Settings.HomePage)
     End Sub
 
     Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
@@ -96,14 +93,13 @@ Public Class frmBrowser
 End Class
 
 Module Module1
-    Public Sub FormPopUp(ByVal Form As Object)
+    Public Sub FormPopUp(ByVal Form As Form)
 
-        Dim forms As Form = TryCast(Form, Form)
         FormBlurry.Size = frmContainer.Size
         FormBlurry.Location = frmContainer.Location
         FormBlurry.ShowInTaskbar = False
         FormBlurry.Show()
-        forms.Show(FormBlurry)
+        Form.Show(FormBlurry)
 
     End Sub
 End Module
