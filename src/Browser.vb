@@ -60,7 +60,7 @@ Public Class frmBrowser
     End Sub
 
     Private Sub tbSearch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbSearch.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             browser.Load("http://www.search.example/search?q=" & Uri.EscapeDataString(tbSearch.Text))
         End If
     End Sub
