@@ -88,7 +88,8 @@ Namespace CefSharp.WinForms
             MyBase.OnHandleCreated(e)
             If Not started Then
                 started = True
-                Reload()
+                'Like CEF, load once the window is made: after the form's other controls have their handles.
+                BeginInvoke(New MethodInvoker(AddressOf Reload))
             End If
         End Sub
 
