@@ -92,7 +92,7 @@ Public Class frmBrowser
 
 End Class
 
-Module Module1
+Module PopUp
     Public Sub FormPopUp(ByVal Form As Form)
 
         FormBlurry.Size = frmContainer.Size
